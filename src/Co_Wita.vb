@@ -29,7 +29,9 @@ Public Class Co_Wita
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ' Co_Dane is modal, so Close runs only after it is closed.
-        Me.Hide() : Co_Dane.Visible = False : Timer1.Stop() : Co_Dane.ShowDialog()
+        Me.Hide() : Co_Dane.Visible = False : Timer1.Stop()
+        Call Czytaj_Msg()
+        Co_Dane.ShowDialog()
         Close()
     End Sub
 

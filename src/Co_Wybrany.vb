@@ -265,8 +265,10 @@ Public Class Co_Wybrany
                 Num_podgr = Wybr_platew - 72
         End Select
         ' With Tplus the combo holds fewer entries, so the position is shifted down by
-        ' Num_dod_tlsch before it is used as an index into it. This uses the same thresholds as
-        ' btnDalejpl_Click.
+        ' Num_dod_tlsch before it is used as an index into it. These thresholds are full
+        ' positions: each hidden thickest entry (2 and 5 at heights 0 to 2, 3 and 7 at 3, 3, 7 and
+        ' 10 at 4 and 5, 2, 5 and 8 at 6 and 7, 2 and 5 above) shifts the later ones, so they are
+        ' not btnDalejpl_Click's short-list thresholds.
         If Tplus Then
             Select Case Num_wys
                 Case 0 To 2
@@ -275,10 +277,10 @@ Public Class Co_Wybrany
                     If Num_podgr > 2 Then Num_dod_tlsch = 1
                 Case 4 To 5
                     If Num_podgr > 2 Then Num_dod_tlsch = 1
-                    If Num_podgr > 5 Then Num_dod_tlsch = Num_dod_tlsch + 1
+                    If Num_podgr > 6 Then Num_dod_tlsch = Num_dod_tlsch + 1
                 Case 6 To 7
                     If Num_podgr > 1 Then Num_dod_tlsch = 1
-                    If Num_podgr > 3 Then Num_dod_tlsch = Num_dod_tlsch + 1
+                    If Num_podgr > 4 Then Num_dod_tlsch = Num_dod_tlsch + 1
                 Case Else
                     If Num_podgr > 1 Then Num_dod_tlsch = 1
             End Select
@@ -425,7 +427,6 @@ Public Class Co_Wybrany
                         t25 = True
                         t30 = True
                     Case Is >= 6
-                        t25 = True
                         t30 = True
                 End Select
             Case 2
@@ -439,6 +440,7 @@ Public Class Co_Wybrany
                         t25 = True
                         t30 = True
                     Case Is >= 8
+                        t25 = True
                         t30 = True
                 End Select
             Case 3
@@ -488,11 +490,12 @@ Public Class Co_Wybrany
     Private Sub cmbListaH_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbListaH.SelectedIndexChanged
         Num_wys = cmbListaH.SelectedIndex
         Lista_pdgr()
-        ' Clamped so that Items(Num_podgr - 1) stays inside the new list, which can be shorter
-        ' than the previous height's. Values below 1 select the first entry.
-        If Num_podgr > cmbLista_pdgr.Items.Count Then Num_podgr = cmbLista_pdgr.Items.Count
-        If Num_podgr < 1 Then Num_podgr = 1
-        cmbLista_pdgr.Text = cmbLista_pdgr.Items(Num_podgr - 1).ToString
+        ' Num_podgr is the 0-based list position. It is clamped so that Items(Num_podgr) stays
+        ' inside the new list, which can be shorter than the previous height's. Values below 0
+        ' select the first entry.
+        If Num_podgr > cmbLista_pdgr.Items.Count - 1 Then Num_podgr = cmbLista_pdgr.Items.Count - 1
+        If Num_podgr < 0 Then Num_podgr = 0
+        cmbLista_pdgr.Text = cmbLista_pdgr.Items(Num_podgr).ToString
         If Tplus Then Pokaz_grub_plus()
     End Sub
 
