@@ -1,16 +1,24 @@
 ''' <summary>
-''' Base of the tests that drive the real forms: it keeps GAL.cfg as it was, closes every message
-''' box as it appears and keeps its title and text.
+''' Base of the tests that drive the real forms: each starts from GAL.cfg as shipped, and every
+''' message box is closed as it appears, its title and text kept.
 ''' </summary>
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 Public MustInherit Class FormTest
     Implements IDisposable
 
     Protected Shared ReadOnly Cfg As String = Path.Combine(Application.StartupPath, "GAL.cfg")
-    Private ReadOnly savedCfg As Byte() = File.ReadAllBytes(Cfg)
+    Protected Shared ReadOnly ShippedCfg As String = Path.Combine(Application.StartupPath, "GAL.shipped.cfg")
     ''' <summary>"title|text" of each message box shown.</summary>
     Protected ReadOnly Messages As New List(Of String)
     Private WithEvents boxCloser As New Timer With {.Interval = 50, .Enabled = True}
+
+    Shared Sub New()
+        AddHandler Application.ThreadException, Sub(s, e) Fail(e.Exception)
+    End Sub
+
+    Public Sub New()
+        File.Copy(ShippedCfg, Cfg, True)
+    End Sub
 
     Private Sub boxCloser_Tick(sender As Object, e As EventArgs) Handles boxCloser.Tick
         For Each f As Form In Application.OpenForms
@@ -42,15 +50,32 @@ Public MustInherit Class FormTest
         File.WriteAllText(Cfg, String.Join(vbCrLf, lines) & vbCrLf)
     End Sub
 
-    ''' <summary>Runs action from a timer tick, so it runs inside the modal loop that the next call starts.</summary>
-    Protected Shared Sub Later(action As Action)
+    ''' <summary>
+    ''' Runs action from a timer tick once the dialog is shown, inside the modal loop that the next
+    ''' call starts. A failure there closes the dialogs and fails the test when it ends.
+    ''' </summary>
+    Protected Shared Sub WhenShown(dialog As Form, action As Action)
         Dim t As New Timer With {.Interval = 50}
         AddHandler t.Tick, Sub()
+                               If Not dialog.Visible Then Return
                                t.Stop()
                                t.Dispose()
-                               action()
+                               Try
+                                   action()
+                               Catch ex As Exception
+                                   Fail(ex)
+                               End Try
                            End Sub
         t.Start()
+    End Sub
+
+    Private Shared failure As Exception
+
+    Private Shared Sub Fail(ex As Exception)
+        If failure Is Nothing Then failure = ex
+        For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList()
+            f.Close()
+        Next
     End Sub
 
     ''' <summary>Clicks a control that has no PerformClick, such as a PictureBox.</summary>
@@ -60,6 +85,12 @@ Public MustInherit Class FormTest
 
     Public Sub Dispose() Implements IDisposable.Dispose
         boxCloser.Dispose()
-        File.WriteAllBytes(Cfg, savedCfg)
+        ' Dialogs whose owner is gone crash Mono's finalizer, so the default instances go now.
+        Global.Tortato.My.MyProject.Forms.Co_Dane = Nothing
+        Global.Tortato.My.MyProject.Forms.Co_Wybrany = Nothing
+        File.Copy(ShippedCfg, Cfg, True)
+        Dim ex = failure
+        failure = Nothing
+        If ex IsNot Nothing Then Throw New Exception("Failed inside a dialog", ex)
     End Sub
 End Class

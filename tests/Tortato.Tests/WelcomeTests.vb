@@ -39,7 +39,7 @@ Public Class WelcomeTests
     <Fact>
     Public Sub ExitWritesGalCfgThatTheNextStartReadsBack()
         ' Every line but the changed ones is written as GAL.cfg ships it.
-        Dim expected = File.ReadAllLines(Cfg)
+        Dim expected = File.ReadAllLines(ShippedCfg)
         expected(0) = "3,Jezyk"
         expected(3) = "7.5,""rozp_L"""
         Using w As New Co_Wita
