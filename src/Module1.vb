@@ -49,7 +49,8 @@ Module Module1
         CzytajSng = CSng(Txt)
         Exit Function
 ' Error 13 is a type mismatch from CSng on non-numeric text. WyjscieSng is only ever set to False
-' here, so callers reset it before reading. Other errors leave it unchanged and return 0.
+' here, so callers reset it before reading. Other errors, such as 6 for a number too large for
+' Single, show their number and also return 0 with WyjscieSng = False.
 errorhandler:
         ieret = Err.Number
         If ieret = 13 Then
@@ -58,6 +59,7 @@ errorhandler:
             WyjscieSng = False
         Else
             MsgBox(msg & " " & Format(Err.Number, ""), MsgBoxStyle.Exclamation, "TORTATO")
+            WyjscieSng = False
         End If
         Exit Function
     End Function
