@@ -67,10 +67,8 @@ errorhandler:
     ''' Formats in the current culture, then turns commas into dots, e.g. 2.5 with "0.00" gives
     ''' "2,50" and then "2.50".
     ''' </summary>
-    Function NaszFor(ByVal liczba As Single, ByVal a As String) As String
-        Dim liczbastring As String
-        liczbastring = Format(liczba, a)
-        NaszFor = Replace(liczbastring, ",", ".")
+    Function NaszFor(ByVal liczba As Single, ByVal wzor As String) As String
+        NaszFor = Replace(Format(liczba, wzor), ",", ".")
     End Function
     Sub Zapisz_cfg()
         ' Overwrites GAL.cfg on every save. The line order is the file layout. Write followed by
