@@ -13,7 +13,7 @@ Module Module1
     Function CzytajSng(ByVal Txt As String) As Single
         Dim msg As String
         Dim dlug As Integer
-        Dim il, ieret As Integer
+        Dim il As Integer
         Dim mob As Integer
         msg = Msgtxt(18)
         msg = msg & vbCr & Msgtxt(37)
@@ -52,8 +52,7 @@ Module Module1
 ' here, so callers reset it before reading. Other errors, such as 6 for a number too large for
 ' Single, show their number and also return 0 with WyjscieSng = False.
 errorhandler:
-        ieret = Err.Number
-        If ieret = 13 Then
+        If Err.Number = 13 Then
             MsgBox(msg, MsgBoxStyle.Exclamation, Msgtxt(36))
             CzytajSng = 0.0
             WyjscieSng = False
