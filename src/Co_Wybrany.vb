@@ -294,7 +294,7 @@ Public Class Co_Wybrany
         ' Throws if Num_podgr is outside the list just built, for example when TypPr is neither 11
         ' nor 21 and the list is empty.
         cmbLista_pdgr.Text = cmbLista_pdgr.Items(Num_podgr).ToString
-        ' Jezyk indexes both button image lists, and its order (0 default, 1 en, 2 ru, 3 de) must
+        ' Jezyk indexes both button image lists, and its order (0 pl, 1 en, 2 ru, 3 de) must
         ' match the image keys. A value outside 0-3 throws here.
         btnDalejpl.Image = ImageList1.Images(Jezyk)
         btnWroc.Image = ImageList2.Images(Jezyk)
